@@ -128,6 +128,10 @@ Partial Class SlideShowForm
         Me.Button4.Text = "Update"
         Me.Button4.UseVisualStyleBackColor = True
         '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        '
         'SlideShowForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
