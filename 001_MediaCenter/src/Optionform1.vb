@@ -6,8 +6,8 @@ Public Class Optionform1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' ColorDialog keeps its last accepted colour, Black until one is chosen, so an unopened or
-        ' cancelled dialog still sets that colour.
+        ' ColorDialog keeps its last accepted colour, the main window's own colour from Load until
+        ' one is chosen, so an unopened or cancelled dialog still sets that colour.
         Form1.BackColor = ColorDialog1.Color
         Form1.ForeColor = ColorDialog2.Color
         Me.Hide()
@@ -53,6 +53,7 @@ Public Class Optionform1
     End Sub
 
     Private Sub Optionform1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ColorDialog1.Color = Form1.BackColor
+        ColorDialog2.Color = Form1.ForeColor
     End Sub
 End Class

@@ -742,12 +742,12 @@ Public Class SlideShowForm
             TextBox2.Text = "0"
         End If
 
-        ' The box text is converted to Integer implicitly. Empty text contains none of the listed
-        ' characters, so it is not reset to "0" before this conversion. A value of "0" collapses
-        ' the preview to nothing on that axis. Height is applied before width, and each is set on
-        ' its own, so the aspect ratio is not preserved.
-        PictureBox1.Height = TextBox1.Text
-        PictureBox1.Width = TextBox2.Text
+        ' Val reads the digits the box text starts with, passing over spaces, and gives 0 where
+        ' there are none, as for an empty box or one that starts with a capital or a quote, which
+        ' the lists above let through. A value of 0 collapses the preview to nothing on that axis. Height is applied before width, and each is
+        ' set on its own, so the aspect ratio is not preserved.
+        PictureBox1.Height = Val(TextBox1.Text)
+        PictureBox1.Width = Val(TextBox2.Text)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

@@ -31,6 +31,10 @@ Public Class ProgramTests
         End Using
         Run(Sub(main)
                 ClickAndAnswer(main.Button1, Sub(dialog)
+                                                 ' Give the dialog a second to draw the thumbnails of the pictures in its folder, as a
+                                                 ' person would: under Mono, Open pressed while it draws them never returns.
+                                                 Dim shown = DateTime.Now
+                                                 WaitUntil(Function() DateTime.Now > shown.AddSeconds(1))
                                                  dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
                                                  ButtonOf(dialog, "Open").PerformClick()
                                              End Sub)
@@ -45,6 +49,9 @@ Public Class ProgramTests
                 main.Button2.PerformClick()
                 Dim options = Forms.Optionform1
                 Assert.True(options.Visible)
+                Dim original = {main.BackColor, main.ForeColor}
+                options.Button3.PerformClick()
+                Assert.Equal(original, {main.BackColor, main.ForeColor})
                 Dim back = PickColour(options.Button1, 3)
                 Dim fore = PickColour(options.Button5, 20)
                 options.CheckBox3.Checked = False

@@ -31,6 +31,8 @@ Public Class SlideShowFormTests
                 Dim dialog = OpenWithPicture(main)
                 Preview(dialog, "50", "70")
                 Assert.Equal(New Size(70, 50), dialog.PictureBox1.Size)
+                Preview(dialog, "", "AB")
+                Assert.Equal(Size.Empty, dialog.PictureBox1.Size)
             End Sub)
     End Sub
 
