@@ -744,8 +744,9 @@ Public Class SlideShowForm
 
         ' Val reads the digits the box text starts with, passing over spaces, and gives 0 where
         ' there are none, as for an empty box or one that starts with a capital or a quote, which
-        ' the lists above let through. A value of 0 collapses the preview to nothing on that axis. Height is applied before width, and each is
-        ' set on its own, so the aspect ratio is not preserved.
+        ' the lists above let through. A value of 0 collapses the preview to nothing on that axis.
+        ' Height is applied before width, and each is set on its own, so the aspect ratio is not
+        ' preserved.
         PictureBox1.Height = Val(TextBox1.Text)
         PictureBox1.Width = Val(TextBox2.Text)
     End Sub
